@@ -22,7 +22,7 @@ Public Class Form1
         ' On .NET Framework Process.Start goes through the shell, so the picture opens in its
         ' associated viewer.
         Process.Start(New ProcessStartInfo(loconobackslash + "\wiring.jpg") With {
-            .WorkingDirectory = userfold1 + "\p2vflash"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
@@ -35,7 +35,7 @@ Public Class Form1
         ' The working directory is the script's folder, so relative paths inside startdm.bat
         ' resolve there.
         Process.Start(New ProcessStartInfo(loconobackslash + "\startdm.bat") With {
-            .WorkingDirectory = userfold1 + "\p2vflash"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
@@ -46,7 +46,7 @@ Public Class Form1
         Dim loconobackslash As String = userfold1 + "\p2vflash"
 
         Process.Start(New ProcessStartInfo(loconobackslash + "\bootme.jpg") With {
-            .WorkingDirectory = userfold1 + "\p2vflash"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
@@ -57,7 +57,7 @@ Public Class Form1
         Dim loconobackslash As String = userfold1 + "\p2vflash"
 
         Process.Start(New ProcessStartInfo(loconobackslash + "\putty.exe") With {
-            .WorkingDirectory = userfold1 + "\p2vflash"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
@@ -68,7 +68,7 @@ Public Class Form1
         Dim loconobackslash As String = userfold1 + "\p2vflash"
 
         Process.Start(New ProcessStartInfo(loconobackslash + "\putty.txt") With {
-            .WorkingDirectory = userfold1 + "\p2vflash"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
@@ -81,7 +81,7 @@ Public Class Form1
         ' Each flash script runs from its own folder, original or alt, so relative paths in it
         ' resolve there.
         Process.Start(New ProcessStartInfo(loconobackslash + "\valtstar.bat") With {
-            .WorkingDirectory = userfold1 + "\p2vflash\original"
+            .WorkingDirectory = loconobackslash
         })
     End Sub
 
@@ -91,7 +91,7 @@ Public Class Form1
         Dim loconobackslash As String = userfold1 + "\p2vflash\alt"
 
         Process.Start(New ProcessStartInfo(loconobackslash + "\vstart.bat") With {
-            .WorkingDirectory = userfold1 + "\p2vflash\alt"
+            .WorkingDirectory = loconobackslash
         })
 
     End Sub
